@@ -1,0 +1,259 @@
+Imports System.Data.OleDb
+Imports System.Runtime.InteropServices
+Partial Friend Class Form1
+    Inherits System.Windows.Forms.Form
+#Region " Windows Form Designer generated code "
+
+#End Region
+	Public iBoxNum As Integer
+
+    Public BNo5 As Boolean
+    Public BNo4 As Boolean
+
+    Public sSetTExt23 As String
+    Public PassNewString As String
+ 
+    Private Sub TB2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        iBoxNum = 2
+    End Sub
+
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' A record cannot be reopened while an entry's panel (GroupBox2) is open.
+        If GroupBox2.Visible = True Then Exit Sub
+
+        GroupBox1.Visible = True
+        Refresh()
+        If ListView1.SelectedIndices.Count > 0 Then
+        End If
+        ' This reads the row chosen by the last TB3 or TB4 lookup. It needs at least 10 columns in
+        ' ListView1.
+        TextBox2.Text = ListView1.Items(iSetListNum).SubItems(0).Text
+        TextBox3.Text = ListView1.Items(iSetListNum).SubItems(1).Text
+        TextBox4.Text = ListView1.Items(iSetListNum).SubItems(2).Text
+        TextBox5.Text = ListView1.Items(iSetListNum).SubItems(3).Text
+        TextBox6.Text = ListView1.Items(iSetListNum).SubItems(4).Text
+        TextBox7.Text = ListView1.Items(iSetListNum).SubItems(5).Text
+        TextBox8.Text = ListView1.Items(iSetListNum).SubItems(6).Text
+        ComboBox2.Text = ListView1.Items(iSetListNum).SubItems(7).Text
+        TextBox10.Text = ListView1.Items(iSetListNum).SubItems(8).Text
+        ComboBox3.Text = ListView1.Items(iSetListNum).SubItems(9).Text
+
+        Dim i As Integer
+        Dim Item As ListViewItem
+        i = 0
+
+
+        Do While (ListView5.Items.Count <> 0)
+            ListView5.Items.RemoveAt(0)
+        Loop
+
+
+        Do While i < ListView2.Items.Count
+            ' Both codes are trimmed, so padding does not block a match. Every row with the same
+            ' code is copied, not just the first.
+            If (StrComp(ListView2.Items(i).SubItems(0).Text.Trim(), ListView1.Items(iSetListNum).SubItems(0).Text.Trim())) = 0 Then
+
+                Item = ListView5.Items.Add(ListView2.Items(i).SubItems(0).Text, i)
+                Item.SubItems.Add(ListView2.Items(i).SubItems(1).Text)
+                Item.SubItems.Add(ListView2.Items(i).SubItems(2).Text)
+                Item.SubItems.Add(ListView2.Items(i).SubItems(3).Text)
+                Item.SubItems.Add(ListView2.Items(i).SubItems(4).Text)
+                Item.SubItems.Add(ListView2.Items(i).SubItems(5).Text)
+                Item.SubItems.Add(ListView2.Items(i).SubItems(6).Text)
+                Item.SubItems.Add(ListView2.Items(i).SubItems(7).Text)
+                Item.SubItems.Add(ListView2.Items(i).SubItems(8).Text)
+                ' The last column holds the row's index in ListView2, so an entry shown here can
+                ' be traced back to its source row.
+                Item.SubItems.Add(CStr(i))
+            End If
+            i = i + 1
+        Loop
+
+
+        i = 0
+        ' Selecting in ListView5 is enabled again only after the list has been rebuilt.
+        BNo5 = False
+
+        Do While (ListView4.Items.Count <> 0)
+            ListView4.Items.RemoveAt(0)
+        Loop
+
+        Do While i < ListView3.Items.Count
+            If (StrComp(ListView3.Items(i).SubItems(0).Text.Trim(), ListView1.Items(iSetListNum).SubItems(0).Text.Trim())) = 0 Then
+                Item = ListView4.Items.Add(ListView3.Items(i).SubItems(0).Text, i)
+                Item.SubItems.Add(ListView3.Items(i).SubItems(1).Text)
+                Item.SubItems.Add(ListView3.Items(i).SubItems(2).Text)
+                Item.SubItems.Add(ListView3.Items(i).SubItems(3).Text)
+                Item.SubItems.Add(ListView3.Items(i).SubItems(4).Text)
+                ' The last column holds the row's index in ListView3.
+                Item.SubItems.Add(CStr(i))
+            End If
+            i = i + 1
+        Loop
+        BNo4 = False
+        TextBox2.Focus()
+    End Sub
+
+    Private Sub TB3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Only typing in TB3 runs this lookup, because TB3_KeyDown sets iBoxNum to 3 first. When
+        ' TB4's lookup writes into TB3, iBoxNum is 4, so this handler exits and the two lookups
+        ' never trigger each other.
+        If iBoxNum <> 3 Then Exit Sub
+        Dim sHoldBox2 As String
+        Dim sGetLeft As String
+        Dim iCtr As Integer
+        iCtr = 0
+        Do While iCtr < ListView1.Items.Count
+            sHoldBox2 = TB3.Text.Trim()
+            ' This is a prefix match. If the typed text is longer than the field, Mid returns the
+            ' whole field and the compare fails. Empty or blank text equals every zero-length
+            ' prefix, so it selects the first row.
+            sGetLeft = Mid(ListView1.Items(iCtr).SubItems(2).Text.Trim(), 1, Len(sHoldBox2))
+            If StrComp(sHoldBox2, sGetLeft) = 0 Then
+                TB1.Text = ListView1.Items(iCtr).SubItems(0).Text.Trim()
+                TB2.Text = ListView1.Items(iCtr).SubItems(1).Text.Trim()
+                TB4.Text = ListView1.Items(iCtr).SubItems(3).Text.Trim()
+                ' The first matching row wins. Button17_Click later reads the record from this
+                ' index. When nothing matches, the index keeps its old value.
+                iSetListNum = iCtr
+                GoTo Out
+            End If
+            iCtr = iCtr + 1
+        Loop
+        TB1.Text = ""
+        TB2.Text = ""
+        TB3.Text = ""
+        TB4.Text = ""
+Out:
+
+    End Sub
+
+    Private Sub TB4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        If iBoxNum <> 4 Then Exit Sub
+        Dim sHoldBox2 As String
+        Dim sGetLeft As String
+        Dim iCtr As Integer
+        iCtr = 0
+        Do While iCtr < ListView1.Items.Count
+            sHoldBox2 = TB4.Text.Trim()
+            sGetLeft = Mid(ListView1.Items(iCtr).SubItems(3).Text.Trim(), 1, Len(sHoldBox2))
+            ' LCase on both sides makes this lookup case-insensitive, whatever Option Compare is
+            ' set to.
+            If StrComp(LCase(sHoldBox2), LCase(sGetLeft)) = 0 Then
+                TB1.Text = ListView1.Items(iCtr).SubItems(0).Text.Trim()
+                TB2.Text = ListView1.Items(iCtr).SubItems(1).Text.Trim()
+                TB3.Text = ListView1.Items(iCtr).SubItems(2).Text.Trim()
+                iSetListNum = iCtr
+                GoTo Out
+            End If
+            iCtr = iCtr + 1
+        Loop
+        TB1.Text = ""
+        TB2.Text = ""
+        TB3.Text = ""
+        TB4.Text = ""
+Out:
+
+    End Sub
+
+    Private Sub TB4_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        iBoxNum = 4
+    End Sub
+
+    Private Sub TB3_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        iBoxNum = 3
+    End Sub
+
+
+    ''' <summary>
+    ''' This strips leading zeros but never the last character, and the result goes to
+    ''' PassNewString, not the return value. For example, "0120" gives "120", "007" gives "7", "000"
+    ''' gives "0", and "" gives "".
+    ''' </summary>
+    Public Function RemoveZero(ByVal sGetString As String) As Object
+        Dim iGetCTR As Integer
+        Dim sGetNum As String
+        Dim sdoneits As String
+        sdoneits = sGetString
+        iGetCTR = 1
+        ' The loop stops before the last character, so a string of only zeros keeps one "0".
+        Do While iGetCTR < Len(sGetString)
+            sGetNum = Mid(sGetString, iGetCTR, 1)
+            If StrComp(sGetNum, "0") <> 0 Then GoTo out
+            sdoneits = Mid(sGetString, iGetCTR, Len(sdoneits))
+            iGetCTR = iGetCTR + 1
+        Loop
+out:
+        sdoneits = Mid(sGetString, iGetCTR, Len(sdoneits))
+        PassNewString = sdoneits
+        Return Nothing
+    End Function
+
+    Private Sub ListView5_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If BNo5 = True Then Exit Sub
+        bSecondstring = True
+        GroupBox2.Visible = True
+        GroupBox2.Refresh()
+        If ListView5.SelectedIndices.Count > 0 Then
+            iSetListNum5 = ListView5.SelectedIndices(0)
+        End If
+        ' When the selection is cleared, SelectedIndices is empty. iSetListNum5 then still points
+        ' at the previous entry, which is shown again.
+        TextBox14.Text = ListView5.Items(iSetListNum5).SubItems(0).Text
+        TextBox15.Text = ListView5.Items(iSetListNum5).SubItems(1).Text
+        TextBox16.Text = ListView5.Items(iSetListNum5).SubItems(2).Text
+        TextBox17.Text = ListView5.Items(iSetListNum5).SubItems(3).Text
+        TextBox18.Text = ListView5.Items(iSetListNum5).SubItems(4).Text
+        TextBox19.Text = ListView5.Items(iSetListNum5).SubItems(5).Text
+        TextBox20.Text = ListView5.Items(iSetListNum5).SubItems(6).Text
+        TextBox21.Text = ListView5.Items(iSetListNum5).SubItems(7).Text
+        TextBox22.Text = ListView5.Items(iSetListNum5).SubItems(8).Text
+        TextBox14.Focus()
+        GroupBox1.Visible = False
+        Refresh()
+    End Sub
+
+    Private Sub ListView4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If BNo4 = True Then Exit Sub
+        ' GroupBox3 is brought to the front so no other panel hides it. Unlike ListView5's
+        ' handler, this one leaves GroupBox1 visible.
+        GroupBox3.BringToFront()
+        GroupBox3.Visible = True
+        bThirdstring = True
+        GroupBox3.Refresh()
+        If ListView4.SelectedIndices.Count > 0 Then
+            iSetListNum4 = ListView4.SelectedIndices(0)
+        End If
+        TextBox23.Text = ListView4.Items(iSetListNum4).SubItems(0).Text
+        ' This keeps TextBox23's value as loaded, before any edit.
+        sSetTExt23 = TextBox23.Text
+        TextBox24.Text = ListView4.Items(iSetListNum4).SubItems(1).Text
+        ComboBox1.Text = ListView4.Items(iSetListNum4).SubItems(2).Text
+        TextBox26.Text = ListView4.Items(iSetListNum4).SubItems(3).Text
+        TextBox27.Text = ListView4.Items(iSetListNum4).SubItems(4).Text
+        TextBox23.Focus()
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' These flags stop both SelectedIndexChanged handlers from opening a detail panel while
+        ' the lists are being emptied. They are cleared again once the lists are empty.
+        BNo4 = True
+        BNo5 = True
+        Do While (ListView5.Items.Count <> 0)
+            ListView5.Items.RemoveAt(0)
+        Loop
+        Do While (ListView4.Items.Count <> 0)
+            ListView4.Items.RemoveAt(0)
+        Loop
+        GroupBox1.Visible = False
+        Refresh()
+        TB1.Text = ""
+        TB2.Text = ""
+        TB3.Text = ""
+        TB4.Text = ""
+        BNo4 = False
+        BNo5 = False
+    End Sub
+
+End Class
