@@ -53,7 +53,7 @@ Partial Friend Class Form1
     Friend WithEvents TB4 As System.Windows.Forms.TextBox
     Friend WithEvents TB3 As System.Windows.Forms.TextBox
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) ' update bigm button press  !
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click ' update bigm button press  !
         ' Both flags are set before the copy. Later detail and sub-code edits then go to ListView5
         ' and ListView4 instead of ListView2 and ListView3 until the flags are cleared elsewhere.
         bSecondstring = True : bThirdstring = True
@@ -126,7 +126,7 @@ Partial Friend Class Form1
         Me.Refresh()
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) ' it is for key press also the same code
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click ' it is for key press also the same code
 
         Dim DummyBoolean As Boolean = True
         ' Each field goes to row iSetListNum5 of ListView5 when bSecondstring is set, otherwise to
@@ -173,18 +173,18 @@ Partial Friend Class Form1
         Me.Refresh()
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) ' Cancel DAta--set button click
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click ' Cancel DAta--set button click
         ' Cancelling only hides the panel and clears TB1 to TB4. No list is changed.
         GroupBox2.Visible = False : TB1.Text = "" : TB2.Text = "" : TB3.Text = "" : TB4.Text = ""
         Me.Refresh()
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) ' cancel sub-code  button
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click ' cancel sub-code  button
         GroupBox3.Visible = False : Me.Refresh()
         TB1.Text = "" : TB2.Text = "" : TB3.Text = "" : TB4.Text = ""
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) ' update sub-code----------
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click ' update sub-code----------
         Dim DummyBoolean As Boolean = True
         ' Sub-code edits go to row iSetListNum4 of ListView4 when bThirdstring is set, otherwise
         ' to row iSetListNum3 of ListView3.
@@ -206,110 +206,110 @@ Partial Friend Class Form1
         TB1.Text = "" : TB2.Text = "" : TB3.Text = "" : TB4.Text = ""
     End Sub
 
-    Private Sub TextBox4_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox4_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox4.KeyDown
         ' Key value 13 is Enter. Each field hands focus to the next one, and the last field in
         ' each panel wraps back to the first.
         If e.KeyValue = 13 Then TextBox5.Focus()
     End Sub
 
-    Private Sub TextBox2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox2.KeyDown
         If e.KeyValue = 13 Then TextBox3.Focus()
     End Sub
 
-    Private Sub TextBox3_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox3_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox3.KeyDown
         If e.KeyValue = 13 Then TextBox4.Focus()
     End Sub
 
-    Private Sub TextBox5_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox5_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox5.KeyDown
         If e.KeyValue = 13 Then TextBox6.Focus()
     End Sub
 
-    Private Sub TextBox6_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox6_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox6.KeyDown
         If e.KeyValue = 13 Then TextBox7.Focus()
     End Sub
 
-    Private Sub TextBox7_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox7_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox7.KeyDown
         If e.KeyValue = 13 Then TextBox8.Focus()
     End Sub
 
-    Private Sub TextBox8_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox8_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox8.KeyDown
         If e.KeyValue = 13 Then ComboBox2.Focus()
     End Sub
 
-    Private Sub ComboBox2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ComboBox2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox2.KeyDown
         If e.KeyValue = 13 Then TextBox10.Focus()
     End Sub
 
-    Private Sub TextBox10_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox10_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox10.KeyDown
         If e.KeyValue = 13 Then ComboBox3.Focus()
     End Sub
 
-    Private Sub ComboBox3_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ComboBox3_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox3.KeyDown
         If e.KeyValue = 13 Then TextBox12.Focus()
     End Sub
 
-    Private Sub TextBox12_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox12_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox12.KeyDown
         If e.KeyValue = 13 Then TextBox2.Focus()
     End Sub
 
-    Private Sub TextBox14_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox14_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox14.KeyDown
         If e.KeyValue = 13 Then TextBox15.Focus()
     End Sub
 
-    Private Sub TextBox15_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox15_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox15.KeyDown
         If e.KeyValue = 13 Then TextBox16.Focus()
     End Sub
 
-    Private Sub TextBox16_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox16_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox16.KeyDown
         If e.KeyValue = 13 Then TextBox17.Focus()
     End Sub
 
-    Private Sub TextBox17_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox17_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox17.KeyDown
         If e.KeyValue = 13 Then
             TextBox18.Focus()
         End If
     End Sub
 
-    Private Sub TextBox18_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox18_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox18.KeyDown
         If e.KeyValue = 13 Then TextBox19.Focus()
     End Sub
 
-    Private Sub TextBox19_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox19_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox19.KeyDown
         If e.KeyValue = 13 Then TextBox20.Focus()
     End Sub
 
-    Private Sub TextBox20_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox20_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox20.KeyDown
         If e.KeyValue = 13 Then TextBox21.Focus()
     End Sub
 
-    Private Sub TextBox21_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox21_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox21.KeyDown
         If e.KeyValue = 13 Then TextBox22.Focus()
     End Sub
 
-    Private Sub TextBox22_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox22_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox22.KeyDown
         If e.KeyValue = 13 Then TextBox14.Focus()
     End Sub
 
-    Private Sub TextBox23_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox23_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox23.KeyDown
         ' TextBox24 is left out of the Enter chain because SetCount fills it when a sub-code is
         ' added.
         If e.KeyValue = 13 Then ComboBox1.Focus()
     End Sub
 
-    Private Sub ComboBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ComboBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox1.KeyDown
         If e.KeyValue = 13 Then TextBox26.Focus()
     End Sub
 
-    Private Sub TextBox26_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox26_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox26.KeyDown
         If e.KeyValue = 13 Then TextBox27.Focus()
     End Sub
 
-    Private Sub TextBox27_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox27_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox27.KeyDown
         If e.KeyValue = 13 Then TextBox23.Focus()
     End Sub
 
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         ' TextBox24 is overwritten here, so any value typed into it is replaced.
         SetCount()
 
@@ -333,7 +333,7 @@ Partial Friend Class Form1
         GroupBox3.Visible = False : Me.Refresh()
     End Sub
 
-    Private Sub TextBox23_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox23_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox23.Leave
     End Sub
 
     ''' <summary>
@@ -350,7 +350,7 @@ Partial Friend Class Form1
         TextBox24.Text = CStr(j)
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'ADD my code
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click 'ADD my code
         Dim i As Integer = 1 : Dim j As Integer = 1
 
         ' The duplicate test ignores case and surrounding spaces and starts at row 1, so row 0 is
@@ -394,7 +394,7 @@ Exists:
 Firstdone:
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         Dim DummyBoolean As Boolean = True
         Dim ListViewItem As New System.Windows.Forms.ListViewItem
         ' The target list follows bSecondstring, as in Button6. No sign is appended here; only

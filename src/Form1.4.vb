@@ -13,11 +13,11 @@ Partial Friend Class Form1
     Public sSetTExt23 As String
     Public PassNewString As String
  
-    Private Sub TB2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TB2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TB2.KeyDown
         iBoxNum = 2
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         ' A record cannot be reopened while an entry's panel (GroupBox2) is open.
         If GroupBox2.Visible = True Then Exit Sub
 
@@ -94,7 +94,7 @@ Partial Friend Class Form1
         TextBox2.Focus()
     End Sub
 
-    Private Sub TB3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TB3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB3.TextChanged
         ' Only typing in TB3 runs this lookup, because TB3_KeyDown sets iBoxNum to 3 first. When
         ' TB4's lookup writes into TB3, iBoxNum is 4, so this handler exits and the two lookups
         ' never trigger each other.
@@ -128,7 +128,7 @@ Out:
 
     End Sub
 
-    Private Sub TB4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TB4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB4.TextChanged
 
         If iBoxNum <> 4 Then Exit Sub
         Dim sHoldBox2 As String
@@ -157,11 +157,11 @@ Out:
 
     End Sub
 
-    Private Sub TB4_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TB4_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TB4.KeyDown
         iBoxNum = 4
     End Sub
 
-    Private Sub TB3_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TB3_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TB3.KeyDown
         iBoxNum = 3
     End Sub
 
@@ -190,7 +190,7 @@ out:
         Return Nothing
     End Function
 
-    Private Sub ListView5_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ListView5_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView5.SelectedIndexChanged
         If BNo5 = True Then Exit Sub
         bSecondstring = True
         GroupBox2.Visible = True
@@ -214,7 +214,7 @@ out:
         Refresh()
     End Sub
 
-    Private Sub ListView4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ListView4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView4.SelectedIndexChanged
         If BNo4 = True Then Exit Sub
         ' GroupBox3 is brought to the front so no other panel hides it. Unlike ListView5's
         ' handler, this one leaves GroupBox1 visible.
@@ -235,7 +235,7 @@ out:
         TextBox23.Focus()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' These flags stop both SelectedIndexChanged handlers from opening a detail panel while
         ' the lists are being emptied. They are cleared again once the lists are empty.
         BNo4 = True
