@@ -256,4 +256,138 @@ out:
         BNo5 = False
     End Sub
 
+    ''' <summary>
+    ''' The columns of ListView1, ListView2 and ListView3 in the lists' order: their database fields, and
+    ''' their widths in an update or import file (the MaxLength of the box that edits each column).
+    ''' </summary>
+    Public sHeaderFields() As String = {"ItemNumber", "PluNumber", "UPCCode", "ItemDescription", "GroupNumber", "ProductGroupNumber", "GroupID", "ActionFLag", "VATCategory", "ItemTypeFlag", "AL"}
+    Public sPriceFields() As String = {"ItemNumber", "SPNumber", "SPSize", "SPdescription", "SPCost", "SPRetail", "Multiple", "MultipleRetail", "UPCCode"}
+    Public sUserDefineFields() As String = {"ItemNumber", "UserDefinedRecordNumber", "UserDefinedFieldType", "UserDefinedFieldDescriptor", "UserDefinedFieldValue"}
+    Public iHeaderWidths() As Integer = {6, 12, 12, 30, 3, 3, 2, 1, 2, 1, 30}
+    Public iPriceWidths() As Integer = {6, 1, 7, 10, 13, 11, 6, 11, 16}
+    Public iUserDefineWidths() As Integer = {6, 2, 1, 10, 10}
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        DE1.CMItemHeader()
+        DE1.CMRetailPrice()
+        DE1.CMUserDefine()
+        PB2.Maximum = DE1.rsCMItemHeader.RecordCount + DE1.rsCMRetailPrice.RecordCount + DE1.rsCMUserDefine.RecordCount
+        PB2.Value = 0
+        AddRecords(ListView1, DE1.rsCMItemHeader, sHeaderFields)
+        AddRecords(ListView2, DE1.rsCMRetailPrice, sPriceFields)
+        AddRecords(ListView3, DE1.rsCMUserDefine, sUserDefineFields)
+        GroupBox4.Visible = False
+        Refresh()
+    End Sub
+
+    Private Sub AddRecords(ByVal List As ListView, ByVal rs As ADODB.Recordset, ByVal sFields() As String)
+        Dim sValues(sFields.Length - 1) As String
+        Dim i As Integer
+        Do While Not rs.EOF
+            i = 0
+            Do While i < sFields.Length
+                sValues(i) = Trim(rs.Fields(sFields(i)).Value & "")
+                i = i + 1
+            Loop
+            AddRow(List, sValues)
+            rs.MoveNext()
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Adds one row to the list, its item number padded to six digits with leading zeros as Button10
+    ''' pads it, so that Button17 finds an item's records in all three lists. PB2 counts the row.
+    ''' </summary>
+    Private Sub AddRow(ByVal List As ListView, ByVal sValues() As String)
+        While Len(Trim(sValues(0))) < 6
+            sValues(0) = "0" + sValues(0)
+        End While
+        Dim Item As ListViewItem = List.Items.Add(sValues(0), 0)
+        Dim i As Integer = 1
+        Do While i < sValues.Length
+            Item.SubItems.Add(sValues(i))
+            i = i + 1
+        Loop
+        PB2.Value = PB2.Value + 1
+    End Sub
+
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        If OFDIAlog.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim sLines() As String = IO.File.ReadAllLines(OFDIAlog.FileName)
+        PB2.Maximum = sLines.Length
+        PB2.Value = 0
+        For Each sLine As String In sLines
+            ' The first character is the record type; a line of any other type is passed over.
+            Select Case Strings.Left(sLine, 1)
+                Case "H" : AddRow(ListView1, ReadFields(sLine, iHeaderWidths))
+                Case "P" : AddRow(ListView2, ReadFields(sLine, iPriceWidths))
+                Case "U" : AddRow(ListView3, ReadFields(sLine, iUserDefineWidths))
+            End Select
+        Next
+        GroupBox4.Visible = False
+        Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Splits a record line after its type character into fields of the given widths, each trimmed.
+    ''' </summary>
+    Private Function ReadFields(ByVal sLine As String, ByVal iWidths() As Integer) As String()
+        Dim sValues(iWidths.Length - 1) As String
+        Dim iStart As Integer = 2
+        Dim i As Integer = 0
+        Do While i < iWidths.Length
+            sValues(i) = Trim(Mid(sLine, iStart, iWidths(i)))
+            iStart = iStart + iWidths(i)
+            i = i + 1
+        Loop
+        Return sValues
+    End Function
+
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        Dim SaveDialog As New SaveFileDialog
+        SaveDialog.Filter = OFDIAlog.Filter
+        SaveDialog.InitialDirectory = OFDIAlog.InitialDirectory
+        If SaveDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim Writer As New IO.StreamWriter(SaveDialog.FileName)
+        WriteRecords(Writer, "H", ListView1, iHeaderWidths)
+        WriteRecords(Writer, "P", ListView2, iPriceWidths)
+        WriteRecords(Writer, "U", ListView3, iUserDefineWidths)
+        Writer.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Writes one line per row: the record type, then each column left-aligned in its width (LSet pads
+    ''' with spaces and cuts what is longer).
+    ''' </summary>
+    Private Sub WriteRecords(ByVal Writer As IO.StreamWriter, ByVal sType As String, ByVal List As ListView, ByVal iWidths() As Integer)
+        Dim sLine As String
+        Dim i As Integer
+        For Each Item As ListViewItem In List.Items
+            sLine = sType
+            i = 0
+            Do While i < iWidths.Length
+                sLine = sLine & LSet(Item.SubItems(i).Text, iWidths(i))
+                i = i + 1
+            Loop
+            Writer.WriteLine(sLine)
+        Next
+    End Sub
+
+    Private Sub Command2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command2.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        Help.ShowHelp(Me, HelpProvider1.HelpNamespace)
+    End Sub
+
+    Private Sub Form1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+        ' F1 in any box opens the same help file. Mono's HelpProvider shows only help strings, and
+        ' handling the key here keeps Windows from opening the file a second time.
+        If e.KeyCode = Keys.F1 Then
+            Help.ShowHelp(Me, HelpProvider1.HelpNamespace)
+            e.Handled = True
+        End If
+    End Sub
+
 End Class

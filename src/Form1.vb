@@ -97,6 +97,8 @@ Partial Friend Class Form1
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
+        ' Form1_KeyDown sees F1 before the focused box does.
+        Me.KeyPreview = True
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -35,6 +35,39 @@ Module Helpers
         Return Rows
     End Function
 
+    ''' <summary>
+    ''' Answers the next file dialog as a user would: types sFile into its file name box and presses
+    ''' Open or Save, or presses Cancel when sFile is Nothing.
+    ''' </summary>
+    Public Sub AnswerFileDialog(ByVal sFile As String)
+        Dim Answer As New Timer()
+        Answer.Interval = 200
+        AddHandler Answer.Tick, Sub()
+                                    For Each Dialog As Form In Application.OpenForms
+                                        If Dialog.GetType().Name = "DialogForm" Then
+                                            Answer.Stop()
+                                            For Each Box As Control In AllControls(Dialog)
+                                                If Box.GetType() Is GetType(ComboBox) AndAlso CType(Box, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then Box.Text = sFile
+                                            Next
+                                            For Each Box As Control In AllControls(Dialog)
+                                                If TypeOf Box Is Button AndAlso (Box.Text = "Cancel") = (sFile Is Nothing) AndAlso Box.Text <> "Help" Then CType(Box, Button).PerformClick()
+                                            Next
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        Answer.Start()
+    End Sub
+
+    Private Function AllControls(ByVal Parent As Control) As Collections.Generic.List(Of Control)
+        Dim Found As New Collections.Generic.List(Of Control)
+        For Each Child As Control In Parent.Controls
+            Found.Add(Child)
+            Found.AddRange(AllControls(Child))
+        Next
+        Return Found
+    End Function
+
     Public Function OpenForm() As Project1.Form1
         Dim Form As New Project1.Form1()
         Form.Show()
