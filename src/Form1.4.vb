@@ -390,4 +390,130 @@ out:
         End If
     End Sub
 
+    Private Sub ListView1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.SelectedIndexChanged
+        If ListView1.SelectedIndices.Count = 0 Then Exit Sub
+        iSetListNum = ListView1.SelectedIndices(0)
+        ' With iBoxNum at 0 neither the TB3 nor the TB4 lookup runs while the boxes are filled.
+        iBoxNum = 0
+        TB1.Text = ListView1.Items(iSetListNum).SubItems(0).Text.Trim()
+        TB2.Text = ListView1.Items(iSetListNum).SubItems(1).Text.Trim()
+        TB3.Text = ListView1.Items(iSetListNum).SubItems(2).Text.Trim()
+        TB4.Text = ListView1.Items(iSetListNum).SubItems(3).Text.Trim()
+    End Sub
+
+    Private Sub ListView2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView2.SelectedIndexChanged
+        ' Save Update and Add New item in the price panel then go straight to ListView2.
+        bSecondstring = False
+        GroupBox2.Visible = True
+        GroupBox2.Refresh()
+        If ListView2.SelectedIndices.Count > 0 Then
+            iSetListNum2 = ListView2.SelectedIndices(0)
+        End If
+        TextBox14.Text = ListView2.Items(iSetListNum2).SubItems(0).Text
+        TextBox15.Text = ListView2.Items(iSetListNum2).SubItems(1).Text
+        TextBox16.Text = ListView2.Items(iSetListNum2).SubItems(2).Text
+        TextBox17.Text = ListView2.Items(iSetListNum2).SubItems(3).Text
+        TextBox18.Text = ListView2.Items(iSetListNum2).SubItems(4).Text
+        TextBox19.Text = ListView2.Items(iSetListNum2).SubItems(5).Text
+        TextBox20.Text = ListView2.Items(iSetListNum2).SubItems(6).Text
+        TextBox21.Text = ListView2.Items(iSetListNum2).SubItems(7).Text
+        TextBox22.Text = ListView2.Items(iSetListNum2).SubItems(8).Text
+        TextBox14.Focus()
+        Refresh()
+    End Sub
+
+    Private Sub ListView3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView3.SelectedIndexChanged
+        ' Save Update in the user-defined panel then goes straight to ListView3.
+        GroupBox3.BringToFront()
+        GroupBox3.Visible = True
+        bThirdstring = False
+        GroupBox3.Refresh()
+        If ListView3.SelectedIndices.Count > 0 Then
+            iSetListNum3 = ListView3.SelectedIndices(0)
+        End If
+        TextBox23.Text = ListView3.Items(iSetListNum3).SubItems(0).Text
+        sSetTExt23 = TextBox23.Text
+        TextBox24.Text = ListView3.Items(iSetListNum3).SubItems(1).Text
+        ComboBox1.Text = ListView3.Items(iSetListNum3).SubItems(2).Text
+        TextBox26.Text = ListView3.Items(iSetListNum3).SubItems(3).Text
+        TextBox27.Text = ListView3.Items(iSetListNum3).SubItems(4).Text
+        TextBox23.Focus()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        GroupBox5.BringToFront()
+        GroupBox5.Visible = True
+        PB1.Visible = True
+        Label1.Visible = True
+        ' A ListView1 row updates the item of its number where the database holds it already, and
+        ' is added otherwise. Items that the list does not hold stay as they are.
+        StartLoading("ItemHeader", ListView1.Items.Count)
+        DsHeader1.Clear()
+        DAHeader.Fill(DsHeader1)
+        Dim Row As DsHeader.ItemHeaderRow
+        For Each Item As ListViewItem In ListView1.Items
+            Row = DsHeader1.ItemHeader.FindByItemNumber(CInt(Item.SubItems(0).Text))
+            If Row Is Nothing Then
+                Row = DsHeader1.ItemHeader.NewItemHeaderRow()
+                SetFields(Row, Item, sHeaderFields)
+                DsHeader1.ItemHeader.AddItemHeaderRow(Row)
+            Else
+                SetFields(Row, Item, sHeaderFields)
+            End If
+            Loaded()
+        Next
+        DAHeader.Update(DsHeader1)
+        LoadRows(ListView2, DAPrice, DsPrice1, DsPrice1.RetailPrice, sPriceFields)
+        LoadRows(ListView3, DaUserdefine, DsUserD1, DsUserD1.UserDefinedSupRecords, sUserDefineFields)
+        GroupBox5.Visible = False
+        Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Replaces the table's rows in the database with the list's rows: every row read is deleted and
+    ''' each list row is added, its autonumber key given by the database.
+    ''' </summary>
+    Private Sub LoadRows(ByVal List As ListView, ByVal Adapter As OleDbDataAdapter, ByVal Data As DataSet, ByVal Table As DataTable, ByVal sFields() As String)
+        StartLoading(Table.TableName, List.Items.Count)
+        Data.Clear()
+        Adapter.Fill(Data)
+        Dim i As Integer = 0
+        Do While i < Table.Rows.Count
+            Table.Rows(i).Delete()
+            i = i + 1
+        Loop
+        Dim Row As DataRow
+        For Each Item As ListViewItem In List.Items
+            Row = Table.NewRow()
+            SetFields(Row, Item, sFields)
+            Table.Rows.Add(Row)
+            Loaded()
+        Next
+        Adapter.Update(Data)
+    End Sub
+
+    Private Sub SetFields(ByVal Row As DataRow, ByVal Item As ListViewItem, ByVal sFields() As String)
+        Dim i As Integer = 0
+        Do While i < sFields.Length
+            Row(sFields(i)) = Item.SubItems(i).Text
+            i = i + 1
+        Loop
+    End Sub
+
+    ''' <summary>GroupBox5 names the table and counts "Loaded :: Label31 of Label32 records".</summary>
+    Private Sub StartLoading(ByVal sTable As String, ByVal iCount As Integer)
+        Label1.Text = sTable
+        PB1.Maximum = iCount
+        PB1.Value = 0
+        Label31.Text = "0"
+        Label32.Text = CStr(iCount)
+        GroupBox5.Refresh()
+    End Sub
+
+    Private Sub Loaded()
+        PB1.Value = PB1.Value + 1
+        Label31.Text = CStr(PB1.Value)
+        GroupBox5.Refresh()
+    End Sub
+
 End Class
