@@ -145,8 +145,7 @@ Partial Friend Class Form1
             If CheckBox1.Checked = True Then TextBox18.Text = TextBox18.Text & "-" Else TextBox18.Text = TextBox18.Text & "+"
         End If
         If bSecondstring = DummyBoolean Then ListView5.Items(iSetListNum5).SubItems(4).Text = TextBox18.Text Else ListView2.Items(iSetListNum2).SubItems(4).Text = TextBox18.Text
-        ' This field takes its sign from CheckBox2, while the other three signed fields use
-        ' CheckBox1.
+        ' Each signed field takes its sign from the check box beside it, CheckBox1 to CheckBox4.
         If Strings.Right(TextBox19.Text, 1) = "+" Or Strings.Right(TextBox19.Text, 1) = "-" Then
         Else
             If CheckBox2.Checked = True Then TextBox19.Text = TextBox19.Text & "-" Else TextBox19.Text = TextBox19.Text & "+"
@@ -154,12 +153,12 @@ Partial Friend Class Form1
         If bSecondstring = DummyBoolean Then ListView5.Items(iSetListNum5).SubItems(5).Text = TextBox19.Text Else ListView2.Items(iSetListNum2).SubItems(5).Text = TextBox19.Text
         If Strings.Right(TextBox20.Text, 1) = "+" Or Strings.Right(TextBox20.Text, 1) = "-" Then
         Else
-            If CheckBox1.Checked = True Then TextBox20.Text = TextBox20.Text & "-" Else TextBox20.Text = TextBox20.Text & "+"
+            If CheckBox3.Checked = True Then TextBox20.Text = TextBox20.Text & "-" Else TextBox20.Text = TextBox20.Text & "+"
         End If
         If bSecondstring = DummyBoolean Then ListView5.Items(iSetListNum5).SubItems(6).Text = TextBox20.Text Else ListView2.Items(iSetListNum2).SubItems(6).Text = TextBox20.Text
         If Strings.Right(TextBox21.Text, 1) = "+" Or Strings.Right(TextBox21.Text, 1) = "-" Then
         Else
-            If CheckBox1.Checked = True Then TextBox21.Text = TextBox21.Text & "-" Else TextBox21.Text = TextBox21.Text & "+"
+            If CheckBox4.Checked = True Then TextBox21.Text = TextBox21.Text & "-" Else TextBox21.Text = TextBox21.Text & "+"
         End If
         If bSecondstring = DummyBoolean Then ListView5.Items(iSetListNum5).SubItems(7).Text = TextBox21.Text Else ListView2.Items(iSetListNum2).SubItems(7).Text = TextBox21.Text
         If bSecondstring = DummyBoolean Then ListView5.Items(iSetListNum5).SubItems(8).Text = TextBox22.Text Else ListView2.Items(iSetListNum2).SubItems(8).Text = TextBox22.Text
@@ -338,11 +337,10 @@ Partial Friend Class Form1
 
     ''' <summary>
     ''' Fills TextBox24 with 1 plus the number of ListView3 rows whose trimmed code equals
-    ''' TextBox23. The scan starts at row 1, so row 0 is never counted. Example: two matching rows
-    ''' after row 0 give "3".
+    ''' TextBox23. Example: two matching rows give "3".
     ''' </summary>
     Public Sub SetCount()
-        Dim i As Integer = 1 : Dim j As Integer = 1
+        Dim i As Integer = 0 : Dim j As Integer = 1
         While i < ListView3.Items.Count
             If Trim(ListView3.Items(i).SubItems(0).Text) = Trim(TextBox23.Text) Then j += 1
             i += 1
@@ -351,10 +349,10 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click 'ADD my code
-        Dim i As Integer = 1 : Dim j As Integer = 1
+        Dim i As Integer = 0 : Dim j As Integer = 1
 
-        ' The duplicate test ignores case and surrounding spaces and starts at row 1, so row 0 is
-        ' never compared. A match jumps to the message without adding anything.
+        ' The duplicate test ignores case and surrounding spaces and compares every row. A match
+        ' jumps to the message without adding anything.
         While i < ListView1.Items.Count
             If Trim(LCase(ListView1.Items(i).SubItems(0).Text)) = Trim(LCase(TextBox2.Text)) Then GoTo Exists
             i += 1
@@ -409,6 +407,8 @@ Firstdone:
         ListViewItem.SubItems.Add(TextBox20.Text)
         ListViewItem.SubItems.Add(TextBox21.Text)
         ListViewItem.SubItems.Add(TextBox22.Text)
+        ' An empty column 9 marks a new ListView5 row, which Button5 appends to ListView2.
+        If bSecondstring = DummyBoolean Then ListViewItem.SubItems.Add("")
     End Sub
 
 End Class

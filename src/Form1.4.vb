@@ -25,8 +25,8 @@ Partial Friend Class Form1
         Refresh()
         If ListView1.SelectedIndices.Count > 0 Then
         End If
-        ' This reads the row chosen by the last TB3 or TB4 lookup. It needs at least 10 columns in
-        ' ListView1.
+        ' This reads the row chosen by the last TB3 or TB4 lookup or ListView1 click. It needs 11
+        ' columns in ListView1.
         TextBox2.Text = ListView1.Items(iSetListNum).SubItems(0).Text
         TextBox3.Text = ListView1.Items(iSetListNum).SubItems(1).Text
         TextBox4.Text = ListView1.Items(iSetListNum).SubItems(2).Text
@@ -37,6 +37,7 @@ Partial Friend Class Form1
         ComboBox2.Text = ListView1.Items(iSetListNum).SubItems(7).Text
         TextBox10.Text = ListView1.Items(iSetListNum).SubItems(8).Text
         ComboBox3.Text = ListView1.Items(iSetListNum).SubItems(9).Text
+        TextBox12.Text = ListView1.Items(iSetListNum).SubItems(10).Text
 
         Dim i As Integer
         Dim Item As ListViewItem

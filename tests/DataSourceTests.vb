@@ -32,7 +32,7 @@ Public Class DataSourceTests
         IO.File.WriteAllLines(sFile, New String() {"H7     700         000000000700Milk 1L                       001002031011X", "Xjunk", _
                                                    "P7     1 1L     Bottle    0.40+        0.90+      1+    0.90+      000000000700", "U7     01ATaste     Fresh"})
         Using Form As Project1.Form1 = OpenForm()
-            AnswerFileDialog(sFile)
+            AnswerDialog("Open", sFile)
             Form.Button14.PerformClick()
             Assert.False(Form.GroupBox4.Visible)
             Assert.Equal("000007|700|000000000700|Milk 1L|001|002|03|1|01|1|X", ItemTexts(Form.ListView1))
@@ -44,7 +44,7 @@ Public Class DataSourceTests
     <Fact>
     Public Sub CancelledUpdateFileChangesNothing()
         Using Form As Project1.Form1 = OpenForm()
-            AnswerFileDialog(Nothing)
+            AnswerDialog("Cancel")
             Form.Button14.PerformClick()
             Assert.True(Form.GroupBox4.Visible)
             Assert.Equal(0, Form.ListView1.Items.Count)
@@ -63,11 +63,11 @@ Public Class DataSourceTests
         Using Form As Project1.Form1 = OpenForm()
             Form.Button15.PerformClick()
             sLists = New String() {ItemTexts(Form.ListView1), ItemTexts(Form.ListView2), ItemTexts(Form.ListView3)}
-            AnswerFileDialog(sFile)
+            AnswerDialog("Save", sFile)
             Form.Button13.PerformClick()
         End Using
         Using Form As Project1.Form1 = OpenForm()
-            AnswerFileDialog(sFile)
+            AnswerDialog("Open", sFile)
             Form.Button14.PerformClick()
             Assert.Equal(sLists, New String() {ItemTexts(Form.ListView1), ItemTexts(Form.ListView2), ItemTexts(Form.ListView3)})
         End Using

@@ -36,21 +36,24 @@ Module Helpers
     End Function
 
     ''' <summary>
-    ''' Answers the next file dialog as a user would: types sFile into its file name box and presses
-    ''' Open or Save, or presses Cancel when sFile is Nothing.
+    ''' Answers the next dialog as a user would: types sFile, where given, into a file dialog's name box,
+    ''' then presses the button named sButton. It gives up after five seconds.
     ''' </summary>
-    Public Sub AnswerFileDialog(ByVal sFile As String)
+    Public Sub AnswerDialog(ByVal sButton As String, Optional ByVal sFile As String = Nothing)
         Dim Answer As New Timer()
+        Dim iTicks As Integer = 0
         Answer.Interval = 200
         AddHandler Answer.Tick, Sub()
+                                    iTicks += 1
+                                    If iTicks > 25 Then Answer.Stop()
                                     For Each Dialog As Form In Application.OpenForms
-                                        If Dialog.GetType().Name = "DialogForm" Then
+                                        If Not TypeOf Dialog Is Project1.Form1 Then
                                             Answer.Stop()
                                             For Each Box As Control In AllControls(Dialog)
-                                                If Box.GetType() Is GetType(ComboBox) AndAlso CType(Box, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then Box.Text = sFile
+                                                If sFile IsNot Nothing AndAlso Box.GetType() Is GetType(ComboBox) AndAlso CType(Box, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then Box.Text = sFile
                                             Next
                                             For Each Box As Control In AllControls(Dialog)
-                                                If TypeOf Box Is Button AndAlso (Box.Text = "Cancel") = (sFile Is Nothing) AndAlso Box.Text <> "Help" Then CType(Box, Button).PerformClick()
+                                                If TypeOf Box Is Button AndAlso Box.Text = sButton Then CType(Box, Button).PerformClick()
                                             Next
                                             Exit For
                                         End If
@@ -72,6 +75,15 @@ Module Helpers
         Dim Form As New Project1.Form1()
         Form.Show()
         Application.DoEvents()
+        Return Form
+    End Function
+    ''' <summary>Opens Form1 on the lists that Get Data from Database reads: items 1 and 2, a price record of each, a user-defined record of item 2.</summary>
+    Public Function OpenWithLists() As Project1.Form1
+        FillDb("sncdb/SNCENTDB.mdb", "INSERT INTO ItemHeader VALUES (1, '100', '000000000100', 'Milk', '001', '002', '03', 'A', '01', '1', 'Lait'), (2, '200', '000000000200', 'Bread', '001', '003', '03', 'A', '01', '1', 'Pain')", _
+               "INSERT INTO RetailPrice(ItemNumber, SPNumber, SPSize, SPdescription, SPCost, SPRetail, Multiple, MultipleRetail, UPCCode) VALUES ('1', '1', '1L', 'Bottle', '0.40+', '0.90+', '1+', '0.90+', '000000000100'), ('2', '1', '400G', 'Loaf', '0.50+', '1.20+', '1+', '1.20+', '000000000200')", _
+               "INSERT INTO UserDefinedSupRecords(ItemNumber, UserDefinedRecordNumber, UserDefinedFieldType, UserDefinedFieldDescriptor, UserDefinedFieldValue) VALUES ('2', '01', 'A', 'Shelf', '4')")
+        Dim Form As Project1.Form1 = OpenForm()
+        Form.Button15.PerformClick()
         Return Form
     End Function
 End Module

@@ -1,14 +1,4 @@
 Public Class ListsAndLoadTests
-    ''' <summary>Opens Form1 on the lists that Get Data from Database reads: items 1 and 2, a price record of each, a user-defined record of item 2.</summary>
-    Private Function OpenWithLists() As Project1.Form1
-        FillDb("sncdb/SNCENTDB.mdb", "INSERT INTO ItemHeader VALUES (1, '100', '000000000100', 'Milk', '001', '002', '03', 'A', '01', '1', 'Lait'), (2, '200', '000000000200', 'Bread', '001', '003', '03', 'A', '01', '1', 'Pain')", _
-               "INSERT INTO RetailPrice(ItemNumber, SPNumber, SPSize, SPdescription, SPCost, SPRetail, Multiple, MultipleRetail, UPCCode) VALUES ('1', '1', '1L', 'Bottle', '0.40+', '0.90+', '1+', '0.90+', '000000000100'), ('2', '1', '400G', 'Loaf', '0.50+', '1.20+', '1+', '1.20+', '000000000200')", _
-               "INSERT INTO UserDefinedSupRecords(ItemNumber, UserDefinedRecordNumber, UserDefinedFieldType, UserDefinedFieldDescriptor, UserDefinedFieldValue) VALUES ('2', '01', 'A', 'Shelf', '4')")
-        Dim Form As Project1.Form1 = OpenForm()
-        Form.Button15.PerformClick()
-        Return Form
-    End Function
-
     <Fact>
     Public Sub ClickedItemIsTheOneEditSelectedItemOpens()
         Using Form As Project1.Form1 = OpenWithLists()
