@@ -121,6 +121,8 @@ Partial Friend Class Form1
             End If
             iCtr = iCtr + 1
         Loop
+        ' No match: iBoxNum 0 keeps the emptied box from running its lookup again on the blank text.
+        iBoxNum = 0
         TB1.Text = ""
         TB2.Text = ""
         TB3.Text = ""
@@ -150,6 +152,8 @@ Out:
             End If
             iCtr = iCtr + 1
         Loop
+        ' No match: iBoxNum 0 keeps the emptied box from running its lookup again on the blank text.
+        iBoxNum = 0
         TB1.Text = ""
         TB2.Text = ""
         TB3.Text = ""

@@ -93,7 +93,7 @@ Public Class DataSourceTests
             Form.Button16.PerformClick()
             Assert.Equal("PriceBook.htm", WaitForLine(sOut, 1))
             ' F1 as the form's key preview passes it on, whichever box has the focus.
-            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Form, New Object() {New KeyEventArgs(Keys.F1)})
+            PressKey(Form, Keys.F1)
             Assert.Equal("PriceBook.htm", WaitForLine(sOut, 2))
         End Using
     End Sub

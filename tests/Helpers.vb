@@ -62,6 +62,11 @@ Module Helpers
         Answer.Start()
     End Sub
 
+    ''' <summary>Raises the control's KeyDown event for the key, as a key press in it does.</summary>
+    Public Sub PressKey(ByVal Box As Control, ByVal Key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Box, New Object() {New KeyEventArgs(Key)})
+    End Sub
+
     Private Function AllControls(ByVal Parent As Control) As Collections.Generic.List(Of Control)
         Dim Found As New Collections.Generic.List(Of Control)
         For Each Child As Control In Parent.Controls
