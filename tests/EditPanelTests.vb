@@ -60,4 +60,24 @@ Public Class EditPanelTests
             Assert.Equal("Crate", Form.ListView2.Items(2).SubItems(3).Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub CancelEditClosesEachPanelWithoutAChange()
+        Using Form As Project1.Form1 = OpenWithLists()
+            Form.ListView1.Items(1).Selected = True
+            Form.Button17.PerformClick()
+            Form.TextBox5.Text = "Changed"
+            Form.Button4.PerformClick()
+            Assert.False(Form.GroupBox1.Visible)
+            Assert.Equal(0, Form.ListView5.Items.Count + Form.ListView4.Items.Count)
+            Form.ListView2.Items(0).Selected = True
+            Form.TextBox17.Text = "Changed"
+            Form.Button7.PerformClick()
+            Form.ListView3.Items(0).Selected = True
+            Form.TextBox26.Text = "Changed"
+            Form.Button8.PerformClick()
+            Assert.False(Form.GroupBox2.Visible Or Form.GroupBox3.Visible)
+            Assert.Equal("Bread|Bottle|Shelf", Form.ListView1.Items(1).SubItems(3).Text & "|" & Form.ListView2.Items(0).SubItems(3).Text & "|" & Form.ListView3.Items(0).SubItems(3).Text)
+        End Using
+    End Sub
 End Class
