@@ -386,6 +386,7 @@ Partial Friend Class Form1
         End While
         ListViewItem.SubItems.Add(TextBox10.Text)
         ListViewItem.SubItems.Add(ComboBox3.Text)
+        ListViewItem.SubItems.Add(TextBox12.Text)
         GoTo Firstdone
 Exists:
         MsgBox(" This Item alredy exists. Try update Button to change Item.")

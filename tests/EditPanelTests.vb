@@ -12,6 +12,21 @@ Public Class EditPanelTests
     End Sub
 
     <Fact>
+    Public Sub AddedItemKeepsItsAlternateLanguageAndOpensForEdit()
+        Using Form As Project1.Form1 = OpenWithLists()
+            Form.ListView1.Items(1).Selected = True
+            Form.Button17.PerformClick()
+            Form.TextBox2.Text = "000009" : Form.TextBox12.Text = "Neuf"
+            Form.Button11.PerformClick()
+            Form.Button4.PerformClick()
+            Form.ListView1.Items(1).Selected = False
+            Form.ListView1.Items(2).Selected = True
+            Form.Button17.PerformClick()
+            Assert.Equal("Neuf", Form.TextBox12.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AddNewUserDefinedRecordCountsRowZero()
         Using Form As Project1.Form1 = OpenWithLists()
             Form.ListView3.Items(0).Selected = True
