@@ -43,7 +43,8 @@ Partial Friend Class Form1
         Dim Item As ListViewItem
         i = 0
 
-
+        ' As in Button4, neither handler opens a record while its list is emptied.
+        BNo5 = True : BNo4 = True
         Do While (ListView5.Items.Count <> 0)
             ListView5.Items.RemoveAt(0)
         Loop

@@ -95,4 +95,21 @@ Public Class EditPanelTests
             Assert.Equal("Bread|Bottle|Shelf", Form.ListView1.Items(1).SubItems(3).Text & "|" & Form.ListView2.Items(0).SubItems(3).Text & "|" & Form.ListView3.Items(0).SubItems(3).Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub EditSelectedItemOpensTheNextItemAfterAPriceRecordWasSaved()
+        Using Form As Project1.Form1 = OpenWithLists()
+            Form.ListView1.Items(1).Selected = True
+            Form.Button17.PerformClick()
+            Form.ListView5.Items(0).Selected = True
+            Form.TextBox19.Text = "1.30+"
+            Form.Button6.PerformClick()
+            Form.Button5.PerformClick()
+            Form.ListView1.Items(1).Selected = False
+            Form.ListView1.Items(0).Selected = True
+            Form.Button17.PerformClick()
+            Assert.Equal("Bottle", Form.ListView5.Items(0).SubItems(3).Text)
+            Assert.Equal("1.30+", Form.ListView2.Items(1).SubItems(5).Text)
+        End Using
+    End Sub
 End Class
