@@ -322,14 +322,14 @@ out:
         Dim sLines() As String = IO.File.ReadAllLines(OFDIAlog.FileName)
         PB2.Maximum = sLines.Length
         PB2.Value = 0
-        For Each sLine As String In sLines
+        Dim i As Integer = 0
+        Do While i < sLines.Length
             ' The first character is the record type; a line of any other type is passed over.
-            Select Case Strings.Left(sLine, 1)
-                Case "H" : AddRow(ListView1, ReadFields(sLine, iHeaderWidths))
-                Case "P" : AddRow(ListView2, ReadFields(sLine, iPriceWidths))
-                Case "U" : AddRow(ListView3, ReadFields(sLine, iUserDefineWidths))
-            End Select
-        Next
+            If Strings.Left(sLines(i), 1) = "H" Then AddRow(ListView1, ReadFields(sLines(i), iHeaderWidths))
+            If Strings.Left(sLines(i), 1) = "P" Then AddRow(ListView2, ReadFields(sLines(i), iPriceWidths))
+            If Strings.Left(sLines(i), 1) = "U" Then AddRow(ListView3, ReadFields(sLines(i), iUserDefineWidths))
+            i = i + 1
+        Loop
         GroupBox4.Visible = False
         Refresh()
     End Sub
@@ -368,15 +368,17 @@ out:
     Private Sub WriteRecords(ByVal Writer As IO.StreamWriter, ByVal sType As String, ByVal List As ListView, ByVal iWidths() As Integer)
         Dim sLine As String
         Dim i As Integer
-        For Each Item As ListViewItem In List.Items
+        Dim iRow As Integer = 0
+        Do While iRow < List.Items.Count
             sLine = sType
             i = 0
             Do While i < iWidths.Length
-                sLine = sLine & LSet(Item.SubItems(i).Text, iWidths(i))
+                sLine = sLine & LSet(List.Items(iRow).SubItems(i).Text, iWidths(i))
                 i = i + 1
             Loop
             Writer.WriteLine(sLine)
-        Next
+            iRow = iRow + 1
+        Loop
     End Sub
 
     Private Sub Command2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command2.Click
@@ -457,17 +459,19 @@ out:
         DsHeader1.Clear()
         DAHeader.Fill(DsHeader1)
         Dim Row As DsHeader.ItemHeaderRow
-        For Each Item As ListViewItem In ListView1.Items
-            Row = DsHeader1.ItemHeader.FindByItemNumber(CInt(Item.SubItems(0).Text))
+        Dim i As Integer = 0
+        Do While i < ListView1.Items.Count
+            Row = DsHeader1.ItemHeader.FindByItemNumber(CInt(ListView1.Items(i).SubItems(0).Text))
             If Row Is Nothing Then
                 Row = DsHeader1.ItemHeader.NewItemHeaderRow()
-                SetFields(Row, Item, sHeaderFields)
+                SetFields(Row, ListView1.Items(i), sHeaderFields)
                 DsHeader1.ItemHeader.AddItemHeaderRow(Row)
             Else
-                SetFields(Row, Item, sHeaderFields)
+                SetFields(Row, ListView1.Items(i), sHeaderFields)
             End If
             Loaded()
-        Next
+            i = i + 1
+        Loop
         DAHeader.Update(DsHeader1)
         LoadRows(ListView2, DAPrice, DsPrice1, DsPrice1.RetailPrice, sPriceFields)
         LoadRows(ListView3, DaUserdefine, DsUserD1, DsUserD1.UserDefinedSupRecords, sUserDefineFields)
@@ -489,12 +493,14 @@ out:
             i = i + 1
         Loop
         Dim Row As DataRow
-        For Each Item As ListViewItem In List.Items
+        i = 0
+        Do While i < List.Items.Count
             Row = Table.NewRow()
-            SetFields(Row, Item, sFields)
+            SetFields(Row, List.Items(i), sFields)
             Table.Rows.Add(Row)
             Loaded()
-        Next
+            i = i + 1
+        Loop
         Adapter.Update(Data)
     End Sub
 

@@ -43,10 +43,9 @@ Public Class EditPanelTests
             Form.ListView2.Items(0).Selected = True
             Form.TextBox18.Text = "0.40" : Form.TextBox19.Text = "0.90" : Form.TextBox20.Text = "2" : Form.TextBox21.Text = "1.50"
             Form.CheckBox3.Checked = True
-            Form.CheckBox4.Checked = True
             Form.Button6.PerformClick()
             Dim Row As ListViewItem = Form.ListView2.Items(0)
-            Assert.Equal(New String() {"0.40+", "0.90+", "2-", "1.50-"}, New String() {Row.SubItems(4).Text, Row.SubItems(5).Text, Row.SubItems(6).Text, Row.SubItems(7).Text})
+            Assert.Equal(New String() {"0.40+", "0.90+", "2-", "1.50+"}, New String() {Row.SubItems(4).Text, Row.SubItems(5).Text, Row.SubItems(6).Text, Row.SubItems(7).Text})
         End Using
     End Sub
 

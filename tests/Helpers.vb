@@ -2,11 +2,11 @@
 
 ''' <summary>
 ''' Opens Form1 as the program does and fills the two database files, below the DriveC folder of
-''' the tests' App.config, from the schema that ships with the program.
+''' the program's App.config, from the schema that ships with the program.
 ''' </summary>
 Module Helpers
     Public Function DbPath(ByVal sFile As String) As String
-        Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "drive_c", sFile)
+        Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Configuration.ConfigurationManager.AppSettings("DriveC"), sFile)
     End Function
 
     ''' <summary>Creates the file from PriceBook.sql where it is missing, empties it, then runs sSql.</summary>
@@ -82,9 +82,9 @@ Module Helpers
         Application.DoEvents()
         Return Form
     End Function
-    ''' <summary>Opens Form1 on the lists that Get Data from Database reads: items 1 and 2, a price record of each, a user-defined record of item 2.</summary>
-    Public Function OpenWithLists() As Project1.Form1
-        FillDb("sncdb/SNCENTDB.mdb", "INSERT INTO ItemHeader VALUES (1, '100', '000000000100', 'Milk', '001', '002', '03', 'A', '01', '1', 'Lait'), (2, '200', '000000000200', 'Bread', '001', '003', '03', 'A', '01', '1', 'Pain')", _
+    ''' <summary>Opens Form1 on the lists that Get Data from Database reads: items 1 (described sFirstItem) and 2, a price record of each, a user-defined record of item 2.</summary>
+    Public Function OpenWithLists(Optional ByVal sFirstItem As String = "Milk") As Project1.Form1
+        FillDb("sncdb/SNCENTDB.mdb", "INSERT INTO ItemHeader VALUES (1, '100', '000000000100', '" & sFirstItem & "', '001', '002', '03', 'A', '01', '1', 'Lait'), (2, '200', '000000000200', 'Bread', '001', '003', '03', 'A', '01', '1', 'Pain')", _
                "INSERT INTO RetailPrice(ItemNumber, SPNumber, SPSize, SPdescription, SPCost, SPRetail, Multiple, MultipleRetail, UPCCode) VALUES ('1', '1', '1L', 'Bottle', '0.40+', '0.90+', '1+', '0.90+', '000000000100'), ('2', '1', '400G', 'Loaf', '0.50+', '1.20+', '1+', '1.20+', '000000000200')", _
                "INSERT INTO UserDefinedSupRecords(ItemNumber, UserDefinedRecordNumber, UserDefinedFieldType, UserDefinedFieldDescriptor, UserDefinedFieldValue) VALUES ('2', '01', 'A', 'Shelf', '4')")
         Dim Form As Project1.Form1 = OpenForm()

@@ -1,7 +1,9 @@
 Public Class ListsAndLoadTests
     <Fact>
     Public Sub ClickedItemIsTheOneEditSelectedItemOpens()
-        Using Form As Project1.Form1 = OpenWithLists()
+        Using Form As Project1.Form1 = OpenWithLists("Bread large")
+            PressKey(Form.TB4, Keys.B)
+            Form.TB4.Text = "B"
             Form.ListView1.Items(1).Selected = True
             Assert.Equal(New String() {"000002", "200", "000000000200", "Bread"}, New String() {Form.TB1.Text, Form.TB2.Text, Form.TB3.Text, Form.TB4.Text})
             Form.Button17.PerformClick()
@@ -14,6 +16,10 @@ Public Class ListsAndLoadTests
     <Fact>
     Public Sub ClickedPriceRecordIsSavedAndAddedStraightToListView2()
         Using Form As Project1.Form1 = OpenWithLists()
+            ' An item's Save Update first sends the panel's saves to ListView5; the click sends them back.
+            Form.ListView1.Items(1).Selected = True
+            Form.Button17.PerformClick()
+            Form.Button5.PerformClick()
             Form.ListView2.Items(1).Selected = True
             Assert.True(Form.GroupBox2.Visible)
             Assert.Equal("Loaf", Form.TextBox17.Text)
@@ -25,13 +31,16 @@ Public Class ListsAndLoadTests
             Form.ListView2.Items(0).Selected = True
             Form.Button12.PerformClick()
             Assert.Equal(3, Form.ListView2.Items.Count)
-            Assert.Equal(0, Form.ListView5.Items.Count)
+            Assert.Equal(1, Form.ListView5.Items.Count)
         End Using
     End Sub
 
     <Fact>
     Public Sub ClickedUserDefinedRecordIsSavedToListView3()
         Using Form As Project1.Form1 = OpenWithLists()
+            Form.ListView1.Items(1).Selected = True
+            Form.Button17.PerformClick()
+            Form.Button5.PerformClick()
             Form.ListView3.Items(0).Selected = True
             Assert.True(Form.GroupBox3.Visible)
             Assert.Equal("Shelf", Form.TextBox26.Text)
