@@ -749,7 +749,7 @@ Partial Friend Class Form1
         '
         'OFDIAlog
         '
-        Me.OFDIAlog.Filter = """Downloadfiles (*.hld)|*.hld|All files (*.*)|*.*"""
+        Me.OFDIAlog.Filter = "Downloadfiles (*.hld)|*.hld|All files (*.*)|*.*"
         Me.OFDIAlog.InitialDirectory = "c:\pos"
         '
         'GroupBox2

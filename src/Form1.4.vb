@@ -18,8 +18,10 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
-        ' A record cannot be reopened while an entry's panel (GroupBox2) is open.
+        ' A record cannot be reopened while an entry's panel (GroupBox2) is open, and an empty list has
+        ' none to open.
         If GroupBox2.Visible = True Then Exit Sub
+        If ListView1.Items.Count = 0 Then Exit Sub
 
         GroupBox1.Visible = True
         Refresh()

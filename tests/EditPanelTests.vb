@@ -96,6 +96,16 @@ Public Class EditPanelTests
     End Sub
 
     <Fact>
+    Public Sub EditSelectedItemOnAnEmptyPriceBookOpensNothing()
+        FillDb("sncdb/SNCENTDB.mdb")
+        Using Form As Project1.Form1 = OpenForm()
+            Form.Button15.PerformClick()
+            Form.Button17.PerformClick()
+            Assert.False(Form.GroupBox1.Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EditSelectedItemOpensTheNextItemAfterAPriceRecordWasSaved()
         Using Form As Project1.Form1 = OpenWithLists()
             Form.ListView1.Items(1).Selected = True

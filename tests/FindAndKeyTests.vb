@@ -5,6 +5,8 @@ Public Class FindAndKeyTests
             PressKey(Form.TB3, Keys.D0)
             Form.TB3.Text = "0000000002"
             Assert.Equal(New String() {"000002", "200", "Bread"}, New String() {Form.TB1.Text, Form.TB2.Text, Form.TB4.Text})
+            Form.TB3.Text = "9"
+            Assert.Equal("", Form.TB1.Text & Form.TB2.Text & Form.TB3.Text & Form.TB4.Text)
             Form.Button17.PerformClick()
             Assert.Equal("000002", Form.TextBox2.Text)
         End Using
