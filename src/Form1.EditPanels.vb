@@ -120,7 +120,6 @@ Partial Friend Class Form1
             End If
             x = x + 1
         End While
-        x = 0
         GroupBox1.Visible = False
         TB1.Text = "" : TB2.Text = "" : TB3.Text = "" : TB4.Text = ""
         Me.Refresh()
@@ -332,9 +331,6 @@ Partial Friend Class Form1
         GroupBox3.Visible = False : Me.Refresh()
     End Sub
 
-    Private Sub TextBox23_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox23.Leave
-    End Sub
-
     ''' <summary>
     ''' Fills TextBox24 with 1 plus the number of ListView3 rows whose trimmed code equals
     ''' TextBox23. Example: two matching rows give "3".
@@ -349,7 +345,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click 'ADD my code
-        Dim i As Integer = 0 : Dim j As Integer = 1
+        Dim i As Integer = 0
 
         ' The duplicate test ignores case and surrounding spaces and compares every row. A match
         ' jumps to the message without adding anything.
@@ -357,7 +353,7 @@ Partial Friend Class Form1
             If Trim(LCase(ListView1.Items(i).SubItems(0).Text)) = Trim(LCase(TextBox2.Text)) Then GoTo Exists
             i += 1
         End While
-        i = 1 : Dim ListViewItem As New System.Windows.Forms.ListViewItem
+        Dim ListViewItem As System.Windows.Forms.ListViewItem
         ListViewItem = ListView1.Items.Add(TextBox2.Text, 0) 'txt2 insered in listview 1 
         ListViewItem.SubItems.Add(TextBox3.Text)
         ' Fixed widths are 12 digits for TextBox4, 3 for TextBox6 and TextBox7, and 2 for TextBox8
@@ -395,7 +391,7 @@ Firstdone:
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         Dim DummyBoolean As Boolean = True
-        Dim ListViewItem As New System.Windows.Forms.ListViewItem
+        Dim ListViewItem As System.Windows.Forms.ListViewItem
         ' The target list follows bSecondstring, as in Button6. No sign is appended here; only
         ' Button6 adds one.
         If bSecondstring = DummyBoolean Then ListViewItem = ListView5.Items.Add(TextBox14.Text, 0) Else _

@@ -1,10 +1,5 @@
-Imports System.Data.OleDb
-Imports System.Runtime.InteropServices
 Partial Friend Class Form1
     Inherits System.Windows.Forms.Form
-#Region " Windows Form Designer generated code "
-
-#End Region
 	Public iBoxNum As Integer
 
     Public BNo5 As Boolean
@@ -25,8 +20,6 @@ Partial Friend Class Form1
 
         GroupBox1.Visible = True
         Refresh()
-        If ListView1.SelectedIndices.Count > 0 Then
-        End If
         ' This reads the row chosen by the last TB3 or TB4 lookup or ListView1 click. It needs 11
         ' columns in ListView1.
         TextBox2.Text = ListView1.Items(iSetListNum).SubItems(0).Text
