@@ -126,15 +126,12 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click ' it is for key press also the same code
-
-        Dim DummyBoolean As Boolean = True
         ' Each field goes to row iSetListNum5 of ListView5 when bSecondstring is set, otherwise to
-        ' row iSetListNum2 of ListView2. Comparing with DummyBoolean is the same as testing the
-        ' flag.
-        If bSecondstring = DummyBoolean Then ListView5.Items(iSetListNum5).SubItems(0).Text = TextBox14.Text Else ListView2.Items(iSetListNum2).SubItems(0).Text = TextBox14.Text
-        If bSecondstring = DummyBoolean Then ListView5.Items(iSetListNum5).SubItems(1).Text = TextBox15.Text Else ListView2.Items(iSetListNum2).SubItems(1).Text = TextBox15.Text
-        If bSecondstring = DummyBoolean Then ListView5.Items(iSetListNum5).SubItems(2).Text = TextBox16.Text Else ListView2.Items(iSetListNum2).SubItems(2).Text = TextBox16.Text
-        If bSecondstring = DummyBoolean Then ListView5.Items(iSetListNum5).SubItems(3).Text = TextBox17.Text Else ListView2.Items(iSetListNum2).SubItems(3).Text = TextBox17.Text
+        ' row iSetListNum2 of ListView2.
+        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(0).Text = TextBox14.Text Else ListView2.Items(iSetListNum2).SubItems(0).Text = TextBox14.Text
+        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(1).Text = TextBox15.Text Else ListView2.Items(iSetListNum2).SubItems(1).Text = TextBox15.Text
+        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(2).Text = TextBox16.Text Else ListView2.Items(iSetListNum2).SubItems(2).Text = TextBox16.Text
+        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(3).Text = TextBox17.Text Else ListView2.Items(iSetListNum2).SubItems(3).Text = TextBox17.Text
 
         ' A value that already ends in a sign is kept. Otherwise a sign is appended and written
         ' back into the box, so a second press does not add another one. Example: "12.50" with
@@ -143,28 +140,28 @@ Partial Friend Class Form1
         Else
             If CheckBox1.Checked = True Then TextBox18.Text = TextBox18.Text & "-" Else TextBox18.Text = TextBox18.Text & "+"
         End If
-        If bSecondstring = DummyBoolean Then ListView5.Items(iSetListNum5).SubItems(4).Text = TextBox18.Text Else ListView2.Items(iSetListNum2).SubItems(4).Text = TextBox18.Text
+        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(4).Text = TextBox18.Text Else ListView2.Items(iSetListNum2).SubItems(4).Text = TextBox18.Text
         ' Each signed field takes its sign from the check box beside it, CheckBox1 to CheckBox4.
         If Strings.Right(TextBox19.Text, 1) = "+" Or Strings.Right(TextBox19.Text, 1) = "-" Then
         Else
             If CheckBox2.Checked = True Then TextBox19.Text = TextBox19.Text & "-" Else TextBox19.Text = TextBox19.Text & "+"
         End If
-        If bSecondstring = DummyBoolean Then ListView5.Items(iSetListNum5).SubItems(5).Text = TextBox19.Text Else ListView2.Items(iSetListNum2).SubItems(5).Text = TextBox19.Text
+        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(5).Text = TextBox19.Text Else ListView2.Items(iSetListNum2).SubItems(5).Text = TextBox19.Text
         If Strings.Right(TextBox20.Text, 1) = "+" Or Strings.Right(TextBox20.Text, 1) = "-" Then
         Else
             If CheckBox3.Checked = True Then TextBox20.Text = TextBox20.Text & "-" Else TextBox20.Text = TextBox20.Text & "+"
         End If
-        If bSecondstring = DummyBoolean Then ListView5.Items(iSetListNum5).SubItems(6).Text = TextBox20.Text Else ListView2.Items(iSetListNum2).SubItems(6).Text = TextBox20.Text
+        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(6).Text = TextBox20.Text Else ListView2.Items(iSetListNum2).SubItems(6).Text = TextBox20.Text
         If Strings.Right(TextBox21.Text, 1) = "+" Or Strings.Right(TextBox21.Text, 1) = "-" Then
         Else
             If CheckBox4.Checked = True Then TextBox21.Text = TextBox21.Text & "-" Else TextBox21.Text = TextBox21.Text & "+"
         End If
-        If bSecondstring = DummyBoolean Then ListView5.Items(iSetListNum5).SubItems(7).Text = TextBox21.Text Else ListView2.Items(iSetListNum2).SubItems(7).Text = TextBox21.Text
-        If bSecondstring = DummyBoolean Then ListView5.Items(iSetListNum5).SubItems(8).Text = TextBox22.Text Else ListView2.Items(iSetListNum2).SubItems(8).Text = TextBox22.Text
+        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(7).Text = TextBox21.Text Else ListView2.Items(iSetListNum2).SubItems(7).Text = TextBox21.Text
+        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(8).Text = TextBox22.Text Else ListView2.Items(iSetListNum2).SubItems(8).Text = TextBox22.Text
 
         GroupBox2.Visible = False : TB1.Text = "" : TB2.Text = "" : TB3.Text = "" : TB4.Text = ""
         ' In pending mode the main-item panel is shown again once the detail panel closes.
-        If bSecondstring = DummyBoolean Then
+        If bSecondstring Then
             GroupBox1.Visible = True
             GroupBox1.Refresh()
         End If
@@ -183,10 +180,9 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click ' update sub-code----------
-        Dim DummyBoolean As Boolean = True
         ' Sub-code edits go to row iSetListNum4 of ListView4 when bThirdstring is set, otherwise
         ' to row iSetListNum3 of ListView3.
-        If bThirdstring = DummyBoolean Then
+        If bThirdstring Then
             ListView4.Items(iSetListNum4).SubItems(0).Text = TextBox23.Text
             ListView4.Items(iSetListNum4).SubItems(1).Text = TextBox24.Text
             ListView4.Items(iSetListNum4).SubItems(2).Text = ComboBox1.Text
@@ -390,11 +386,10 @@ Firstdone:
     End Sub
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        Dim DummyBoolean As Boolean = True
         Dim ListViewItem As System.Windows.Forms.ListViewItem
         ' The target list follows bSecondstring, as in Button6. No sign is appended here; only
         ' Button6 adds one.
-        If bSecondstring = DummyBoolean Then ListViewItem = ListView5.Items.Add(TextBox14.Text, 0) Else _
+        If bSecondstring Then ListViewItem = ListView5.Items.Add(TextBox14.Text, 0) Else _
                                               ListViewItem = ListView2.Items.Add(TextBox14.Text, 0) 'add the first text box item
         ListViewItem.SubItems.Add(TextBox15.Text)
         ListViewItem.SubItems.Add(TextBox16.Text)
@@ -405,7 +400,7 @@ Firstdone:
         ListViewItem.SubItems.Add(TextBox21.Text)
         ListViewItem.SubItems.Add(TextBox22.Text)
         ' An empty column 9 marks a new ListView5 row, which Button5 appends to ListView2.
-        If bSecondstring = DummyBoolean Then ListViewItem.SubItems.Add("")
+        If bSecondstring Then ListViewItem.SubItems.Add("")
     End Sub
 
 End Class
