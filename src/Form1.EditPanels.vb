@@ -4,11 +4,11 @@ Partial Friend Class Form1
     ''' Selects the list used by detail edits and additions: ListView5 when True, ListView2 when
     ''' False.
     ''' </summary>
-    Public bSecondstring As Boolean
+    Public bToListView5 As Boolean
     ''' <summary>
     ''' Selects the list used by sub-code edits: ListView4 when True, ListView3 when False.
     ''' </summary>
-    Public bThirdstring As Boolean
+    Public bToListView4 As Boolean
     ''' <summary>
     ''' Row indexes into ListView1 through ListView5 in turn, used by the update buttons. They are
     ''' not range-checked here.
@@ -56,7 +56,7 @@ Partial Friend Class Form1
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click ' update bigm button press  !
         ' Both flags are set before the copy. Later detail and sub-code edits then go to ListView5
         ' and ListView4 instead of ListView2 and ListView3 until the flags are cleared elsewhere.
-        bSecondstring = True : bThirdstring = True
+        bToListView5 = True : bToListView4 = True
         ' Row iSetListNum must already exist in ListView1. It is overwritten column by column in
         ' the order of the main fields.
         ListView1.Items(iSetListNum).SubItems(0).Text = TextBox2.Text
@@ -126,12 +126,12 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click ' it is for key press also the same code
-        ' Each field goes to row iSetListNum5 of ListView5 when bSecondstring is set, otherwise to
+        ' Each field goes to row iSetListNum5 of ListView5 when bToListView5 is set, otherwise to
         ' row iSetListNum2 of ListView2.
-        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(0).Text = TextBox14.Text Else ListView2.Items(iSetListNum2).SubItems(0).Text = TextBox14.Text
-        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(1).Text = TextBox15.Text Else ListView2.Items(iSetListNum2).SubItems(1).Text = TextBox15.Text
-        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(2).Text = TextBox16.Text Else ListView2.Items(iSetListNum2).SubItems(2).Text = TextBox16.Text
-        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(3).Text = TextBox17.Text Else ListView2.Items(iSetListNum2).SubItems(3).Text = TextBox17.Text
+        If bToListView5 Then ListView5.Items(iSetListNum5).SubItems(0).Text = TextBox14.Text Else ListView2.Items(iSetListNum2).SubItems(0).Text = TextBox14.Text
+        If bToListView5 Then ListView5.Items(iSetListNum5).SubItems(1).Text = TextBox15.Text Else ListView2.Items(iSetListNum2).SubItems(1).Text = TextBox15.Text
+        If bToListView5 Then ListView5.Items(iSetListNum5).SubItems(2).Text = TextBox16.Text Else ListView2.Items(iSetListNum2).SubItems(2).Text = TextBox16.Text
+        If bToListView5 Then ListView5.Items(iSetListNum5).SubItems(3).Text = TextBox17.Text Else ListView2.Items(iSetListNum2).SubItems(3).Text = TextBox17.Text
 
         ' A value that already ends in a sign is kept. Otherwise a sign is appended and written
         ' back into the box, so a second press does not add another one. Example: "12.50" with
@@ -140,28 +140,28 @@ Partial Friend Class Form1
         Else
             If CheckBox1.Checked = True Then TextBox18.Text = TextBox18.Text & "-" Else TextBox18.Text = TextBox18.Text & "+"
         End If
-        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(4).Text = TextBox18.Text Else ListView2.Items(iSetListNum2).SubItems(4).Text = TextBox18.Text
+        If bToListView5 Then ListView5.Items(iSetListNum5).SubItems(4).Text = TextBox18.Text Else ListView2.Items(iSetListNum2).SubItems(4).Text = TextBox18.Text
         ' Each signed field takes its sign from the check box beside it, CheckBox1 to CheckBox4.
         If Strings.Right(TextBox19.Text, 1) = "+" Or Strings.Right(TextBox19.Text, 1) = "-" Then
         Else
             If CheckBox2.Checked = True Then TextBox19.Text = TextBox19.Text & "-" Else TextBox19.Text = TextBox19.Text & "+"
         End If
-        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(5).Text = TextBox19.Text Else ListView2.Items(iSetListNum2).SubItems(5).Text = TextBox19.Text
+        If bToListView5 Then ListView5.Items(iSetListNum5).SubItems(5).Text = TextBox19.Text Else ListView2.Items(iSetListNum2).SubItems(5).Text = TextBox19.Text
         If Strings.Right(TextBox20.Text, 1) = "+" Or Strings.Right(TextBox20.Text, 1) = "-" Then
         Else
             If CheckBox3.Checked = True Then TextBox20.Text = TextBox20.Text & "-" Else TextBox20.Text = TextBox20.Text & "+"
         End If
-        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(6).Text = TextBox20.Text Else ListView2.Items(iSetListNum2).SubItems(6).Text = TextBox20.Text
+        If bToListView5 Then ListView5.Items(iSetListNum5).SubItems(6).Text = TextBox20.Text Else ListView2.Items(iSetListNum2).SubItems(6).Text = TextBox20.Text
         If Strings.Right(TextBox21.Text, 1) = "+" Or Strings.Right(TextBox21.Text, 1) = "-" Then
         Else
             If CheckBox4.Checked = True Then TextBox21.Text = TextBox21.Text & "-" Else TextBox21.Text = TextBox21.Text & "+"
         End If
-        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(7).Text = TextBox21.Text Else ListView2.Items(iSetListNum2).SubItems(7).Text = TextBox21.Text
-        If bSecondstring Then ListView5.Items(iSetListNum5).SubItems(8).Text = TextBox22.Text Else ListView2.Items(iSetListNum2).SubItems(8).Text = TextBox22.Text
+        If bToListView5 Then ListView5.Items(iSetListNum5).SubItems(7).Text = TextBox21.Text Else ListView2.Items(iSetListNum2).SubItems(7).Text = TextBox21.Text
+        If bToListView5 Then ListView5.Items(iSetListNum5).SubItems(8).Text = TextBox22.Text Else ListView2.Items(iSetListNum2).SubItems(8).Text = TextBox22.Text
 
         GroupBox2.Visible = False : TB1.Text = "" : TB2.Text = "" : TB3.Text = "" : TB4.Text = ""
         ' In pending mode the main-item panel is shown again once the detail panel closes.
-        If bSecondstring Then
+        If bToListView5 Then
             GroupBox1.Visible = True
             GroupBox1.Refresh()
         End If
@@ -180,9 +180,9 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click ' update sub-code----------
-        ' Sub-code edits go to row iSetListNum4 of ListView4 when bThirdstring is set, otherwise
+        ' Sub-code edits go to row iSetListNum4 of ListView4 when bToListView4 is set, otherwise
         ' to row iSetListNum3 of ListView3.
-        If bThirdstring Then
+        If bToListView4 Then
             ListView4.Items(iSetListNum4).SubItems(0).Text = TextBox23.Text
             ListView4.Items(iSetListNum4).SubItems(1).Text = TextBox24.Text
             ListView4.Items(iSetListNum4).SubItems(2).Text = ComboBox1.Text
@@ -314,7 +314,7 @@ Partial Friend Class Form1
             TextBox23.Text = "0" + TextBox23.Text
         End While
         ' The new row goes straight into ListView3, not the pending ListView4, whatever
-        ' bThirdstring is.
+        ' bToListView4 is.
         Dim ListViewItem As System.Windows.Forms.ListViewItem = ListView3.Items.Add(TextBox23.Text, 0)
         ' "3" from SetCount becomes "03". Values of 100 or more keep all their digits.
         While Len(Trim(TextBox24.Text)) < 2
@@ -387,9 +387,9 @@ Firstdone:
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         Dim ListViewItem As System.Windows.Forms.ListViewItem
-        ' The target list follows bSecondstring, as in Button6. No sign is appended here; only
+        ' The target list follows bToListView5, as in Button6. No sign is appended here; only
         ' Button6 adds one.
-        If bSecondstring Then ListViewItem = ListView5.Items.Add(TextBox14.Text, 0) Else _
+        If bToListView5 Then ListViewItem = ListView5.Items.Add(TextBox14.Text, 0) Else _
                                               ListViewItem = ListView2.Items.Add(TextBox14.Text, 0) 'add the first text box item
         ListViewItem.SubItems.Add(TextBox15.Text)
         ListViewItem.SubItems.Add(TextBox16.Text)
@@ -400,7 +400,7 @@ Firstdone:
         ListViewItem.SubItems.Add(TextBox21.Text)
         ListViewItem.SubItems.Add(TextBox22.Text)
         ' An empty column 9 marks a new ListView5 row, which Button5 appends to ListView2.
-        If bSecondstring Then ListViewItem.SubItems.Add("")
+        If bToListView5 Then ListViewItem.SubItems.Add("")
     End Sub
 
 End Class

@@ -2,10 +2,10 @@ Partial Friend Class Form1
     Inherits System.Windows.Forms.Form
 	Public iBoxNum As Integer
 
-    Public BNo5 As Boolean
-    Public BNo4 As Boolean
+    Public bEmptyingListView5 As Boolean
+    Public bEmptyingListView4 As Boolean
 
-    Public sSetTExt23 As String
+    Public sSetText23 As String
     Public PassNewString As String
  
     Private Sub TB2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TB2.KeyDown
@@ -39,7 +39,7 @@ Partial Friend Class Form1
         i = 0
 
         ' As in Button4, neither handler opens a record while its list is emptied.
-        BNo5 = True : BNo4 = True
+        bEmptyingListView5 = True : bEmptyingListView4 = True
         Do While (ListView5.Items.Count <> 0)
             ListView5.Items.RemoveAt(0)
         Loop
@@ -69,7 +69,7 @@ Partial Friend Class Form1
 
         i = 0
         ' Selecting in ListView5 is enabled again only after the list has been rebuilt.
-        BNo5 = False
+        bEmptyingListView5 = False
 
         Do While (ListView4.Items.Count <> 0)
             ListView4.Items.RemoveAt(0)
@@ -87,7 +87,7 @@ Partial Friend Class Form1
             End If
             i = i + 1
         Loop
-        BNo4 = False
+        bEmptyingListView4 = False
         TextBox2.Focus()
     End Sub
 
@@ -96,17 +96,17 @@ Partial Friend Class Form1
         ' TB4's lookup writes into TB3, iBoxNum is 4, so this handler exits and the two lookups
         ' never trigger each other.
         If iBoxNum <> 3 Then Exit Sub
-        Dim sHoldBox2 As String
+        Dim sTypedText As String
         Dim sGetLeft As String
         Dim iCtr As Integer
         iCtr = 0
         Do While iCtr < ListView1.Items.Count
-            sHoldBox2 = TB3.Text.Trim()
+            sTypedText = TB3.Text.Trim()
             ' This is a prefix match. If the typed text is longer than the field, Mid returns the
             ' whole field and the compare fails. Empty or blank text equals every zero-length
             ' prefix, so it selects the first row.
-            sGetLeft = Mid(ListView1.Items(iCtr).SubItems(2).Text.Trim(), 1, Len(sHoldBox2))
-            If StrComp(sHoldBox2, sGetLeft) = 0 Then
+            sGetLeft = Mid(ListView1.Items(iCtr).SubItems(2).Text.Trim(), 1, Len(sTypedText))
+            If StrComp(sTypedText, sGetLeft) = 0 Then
                 TB1.Text = ListView1.Items(iCtr).SubItems(0).Text.Trim()
                 TB2.Text = ListView1.Items(iCtr).SubItems(1).Text.Trim()
                 TB4.Text = ListView1.Items(iCtr).SubItems(3).Text.Trim()
@@ -130,16 +130,16 @@ Out:
     Private Sub TB4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB4.TextChanged
 
         If iBoxNum <> 4 Then Exit Sub
-        Dim sHoldBox2 As String
+        Dim sTypedText As String
         Dim sGetLeft As String
         Dim iCtr As Integer
         iCtr = 0
         Do While iCtr < ListView1.Items.Count
-            sHoldBox2 = TB4.Text.Trim()
-            sGetLeft = Mid(ListView1.Items(iCtr).SubItems(3).Text.Trim(), 1, Len(sHoldBox2))
+            sTypedText = TB4.Text.Trim()
+            sGetLeft = Mid(ListView1.Items(iCtr).SubItems(3).Text.Trim(), 1, Len(sTypedText))
             ' LCase on both sides makes this lookup case-insensitive, whatever Option Compare is
             ' set to.
-            If StrComp(LCase(sHoldBox2), LCase(sGetLeft)) = 0 Then
+            If StrComp(LCase(sTypedText), LCase(sGetLeft)) = 0 Then
                 TB1.Text = ListView1.Items(iCtr).SubItems(0).Text.Trim()
                 TB2.Text = ListView1.Items(iCtr).SubItems(1).Text.Trim()
                 TB3.Text = ListView1.Items(iCtr).SubItems(2).Text.Trim()
@@ -175,25 +175,25 @@ Out:
     Public Function RemoveZero(ByVal sGetString As String) As Object
         Dim iGetCTR As Integer
         Dim sGetNum As String
-        Dim sdoneits As String
-        sdoneits = sGetString
+        Dim sStripped As String
+        sStripped = sGetString
         iGetCTR = 1
         ' The loop stops before the last character, so a string of only zeros keeps one "0".
         Do While iGetCTR < Len(sGetString)
             sGetNum = Mid(sGetString, iGetCTR, 1)
             If StrComp(sGetNum, "0") <> 0 Then GoTo out
-            sdoneits = Mid(sGetString, iGetCTR, Len(sdoneits))
+            sStripped = Mid(sGetString, iGetCTR, Len(sStripped))
             iGetCTR = iGetCTR + 1
         Loop
 out:
-        sdoneits = Mid(sGetString, iGetCTR, Len(sdoneits))
-        PassNewString = sdoneits
+        sStripped = Mid(sGetString, iGetCTR, Len(sStripped))
+        PassNewString = sStripped
         Return Nothing
     End Function
 
     Private Sub ListView5_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView5.SelectedIndexChanged
-        If BNo5 = True Then Exit Sub
-        bSecondstring = True
+        If bEmptyingListView5 = True Then Exit Sub
+        bToListView5 = True
         GroupBox2.Visible = True
         GroupBox2.Refresh()
         If ListView5.SelectedIndices.Count > 0 Then
@@ -216,19 +216,19 @@ out:
     End Sub
 
     Private Sub ListView4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView4.SelectedIndexChanged
-        If BNo4 = True Then Exit Sub
+        If bEmptyingListView4 = True Then Exit Sub
         ' GroupBox3 is brought to the front so no other panel hides it. Unlike ListView5's
         ' handler, this one leaves GroupBox1 visible.
         GroupBox3.BringToFront()
         GroupBox3.Visible = True
-        bThirdstring = True
+        bToListView4 = True
         GroupBox3.Refresh()
         If ListView4.SelectedIndices.Count > 0 Then
             iSetListNum4 = ListView4.SelectedIndices(0)
         End If
         TextBox23.Text = ListView4.Items(iSetListNum4).SubItems(0).Text
         ' This keeps TextBox23's value as loaded, before any edit.
-        sSetTExt23 = TextBox23.Text
+        sSetText23 = TextBox23.Text
         TextBox24.Text = ListView4.Items(iSetListNum4).SubItems(1).Text
         ComboBox1.Text = ListView4.Items(iSetListNum4).SubItems(2).Text
         TextBox26.Text = ListView4.Items(iSetListNum4).SubItems(3).Text
@@ -239,8 +239,8 @@ out:
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' These flags stop both SelectedIndexChanged handlers from opening a detail panel while
         ' the lists are being emptied. They are cleared again once the lists are empty.
-        BNo4 = True
-        BNo5 = True
+        bEmptyingListView4 = True
+        bEmptyingListView5 = True
         Do While (ListView5.Items.Count <> 0)
             ListView5.Items.RemoveAt(0)
         Loop
@@ -253,8 +253,8 @@ out:
         TB2.Text = ""
         TB3.Text = ""
         TB4.Text = ""
-        BNo4 = False
-        BNo5 = False
+        bEmptyingListView4 = False
+        bEmptyingListView5 = False
     End Sub
 
     ''' <summary>
@@ -406,7 +406,7 @@ out:
 
     Private Sub ListView2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView2.SelectedIndexChanged
         ' Save Update and Add New item in the price panel then go straight to ListView2.
-        bSecondstring = False
+        bToListView5 = False
         GroupBox2.Visible = True
         GroupBox2.Refresh()
         If ListView2.SelectedIndices.Count > 0 Then
@@ -429,13 +429,13 @@ out:
         ' Save Update in the user-defined panel then goes straight to ListView3.
         GroupBox3.BringToFront()
         GroupBox3.Visible = True
-        bThirdstring = False
+        bToListView4 = False
         GroupBox3.Refresh()
         If ListView3.SelectedIndices.Count > 0 Then
             iSetListNum3 = ListView3.SelectedIndices(0)
         End If
         TextBox23.Text = ListView3.Items(iSetListNum3).SubItems(0).Text
-        sSetTExt23 = TextBox23.Text
+        sSetText23 = TextBox23.Text
         TextBox24.Text = ListView3.Items(iSetListNum3).SubItems(1).Text
         ComboBox1.Text = ListView3.Items(iSetListNum3).SubItems(2).Text
         TextBox26.Text = ListView3.Items(iSetListNum3).SubItems(3).Text
