@@ -65,14 +65,13 @@ Public Class DataEnvironment_DE1
 	
 	#Region "Data Command Methods"
 	Public Sub CMItemHeader()
-		' State 0 means closed. The shared connection opens on the first command called and stays
-		' open for the others.
-		If CnPB.State = 0 Then
+		' The shared connection opens on the first command called and stays open for the others.
+		If CnPB.State = ADODB.ObjectStateEnum.adStateClosed Then
 			CnPB.Open()
 		End If
-		' State 1 means open. ADO raises an error when Open is called on an already open
-		' recordset, so each call closes it first and then refetches the whole table.
-		If rsCMItemHeader.State = 1 Then rsCMItemHeader.Close()
+		' ADO raises an error when Open is called on an already open recordset, so each call
+		' closes it first and then refetches the whole table.
+		If rsCMItemHeader.State = ADODB.ObjectStateEnum.adStateOpen Then rsCMItemHeader.Close()
 		' This must be set before Open, because the recordset takes its connection from its source
 		' command.
 		m_CMItemHeader.ActiveConnection = CnPB
@@ -80,19 +79,19 @@ Public Class DataEnvironment_DE1
 	End Sub
 	
 	Public Sub CMRetailPrice()
-		If CnPB.State = 0 Then
+		If CnPB.State = ADODB.ObjectStateEnum.adStateClosed Then
 			CnPB.Open()
 		End If
-		If rsCMRetailPrice.State = 1 Then rsCMRetailPrice.Close()
+		If rsCMRetailPrice.State = ADODB.ObjectStateEnum.adStateOpen Then rsCMRetailPrice.Close()
 		m_CMRetailPrice.ActiveConnection = CnPB
 		rsCMRetailPrice.Open()
 	End Sub
 	
 	Public Sub CMUserDefine()
-		If CnPB.State = 0 Then
+		If CnPB.State = ADODB.ObjectStateEnum.adStateClosed Then
 			CnPB.Open()
 		End If
-		If rsCMUserDefine.State = 1 Then rsCMUserDefine.Close()
+		If rsCMUserDefine.State = ADODB.ObjectStateEnum.adStateOpen Then rsCMUserDefine.Close()
 		m_CMUserDefine.ActiveConnection = CnPB
 		rsCMUserDefine.Open()
 	End Sub

@@ -201,105 +201,105 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub TextBox4_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox4.KeyDown
-        ' Key value 13 is Enter. Each field hands focus to the next one, and the last field in
-        ' each panel wraps back to the first.
-        If e.KeyValue = 13 Then TextBox5.Focus()
+        ' Enter in each field hands focus to the next one, and the last field in each panel wraps
+        ' back to the first.
+        If e.KeyCode = Keys.Enter Then TextBox5.Focus()
     End Sub
 
     Private Sub TextBox2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox2.KeyDown
-        If e.KeyValue = 13 Then TextBox3.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox3.Focus()
     End Sub
 
     Private Sub TextBox3_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox3.KeyDown
-        If e.KeyValue = 13 Then TextBox4.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox4.Focus()
     End Sub
 
     Private Sub TextBox5_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox5.KeyDown
-        If e.KeyValue = 13 Then TextBox6.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox6.Focus()
     End Sub
 
     Private Sub TextBox6_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox6.KeyDown
-        If e.KeyValue = 13 Then TextBox7.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox7.Focus()
     End Sub
 
     Private Sub TextBox7_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox7.KeyDown
-        If e.KeyValue = 13 Then TextBox8.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox8.Focus()
     End Sub
 
     Private Sub TextBox8_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox8.KeyDown
-        If e.KeyValue = 13 Then ComboBox2.Focus()
+        If e.KeyCode = Keys.Enter Then ComboBox2.Focus()
     End Sub
 
     Private Sub ComboBox2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox2.KeyDown
-        If e.KeyValue = 13 Then TextBox10.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox10.Focus()
     End Sub
 
     Private Sub TextBox10_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox10.KeyDown
-        If e.KeyValue = 13 Then ComboBox3.Focus()
+        If e.KeyCode = Keys.Enter Then ComboBox3.Focus()
     End Sub
 
     Private Sub ComboBox3_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox3.KeyDown
-        If e.KeyValue = 13 Then TextBox12.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox12.Focus()
     End Sub
 
     Private Sub TextBox12_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox12.KeyDown
-        If e.KeyValue = 13 Then TextBox2.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox2.Focus()
     End Sub
 
     Private Sub TextBox14_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox14.KeyDown
-        If e.KeyValue = 13 Then TextBox15.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox15.Focus()
     End Sub
 
     Private Sub TextBox15_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox15.KeyDown
-        If e.KeyValue = 13 Then TextBox16.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox16.Focus()
     End Sub
 
     Private Sub TextBox16_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox16.KeyDown
-        If e.KeyValue = 13 Then TextBox17.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox17.Focus()
     End Sub
 
     Private Sub TextBox17_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox17.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyCode = Keys.Enter Then
             TextBox18.Focus()
         End If
     End Sub
 
     Private Sub TextBox18_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox18.KeyDown
-        If e.KeyValue = 13 Then TextBox19.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox19.Focus()
     End Sub
 
     Private Sub TextBox19_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox19.KeyDown
-        If e.KeyValue = 13 Then TextBox20.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox20.Focus()
     End Sub
 
     Private Sub TextBox20_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox20.KeyDown
-        If e.KeyValue = 13 Then TextBox21.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox21.Focus()
     End Sub
 
     Private Sub TextBox21_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox21.KeyDown
-        If e.KeyValue = 13 Then TextBox22.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox22.Focus()
     End Sub
 
     Private Sub TextBox22_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox22.KeyDown
-        If e.KeyValue = 13 Then TextBox14.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox14.Focus()
     End Sub
 
     Private Sub TextBox23_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox23.KeyDown
         ' TextBox24 is left out of the Enter chain because SetCount fills it when a sub-code is
         ' added.
-        If e.KeyValue = 13 Then ComboBox1.Focus()
+        If e.KeyCode = Keys.Enter Then ComboBox1.Focus()
     End Sub
 
     Private Sub ComboBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox1.KeyDown
-        If e.KeyValue = 13 Then TextBox26.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox26.Focus()
     End Sub
 
     Private Sub TextBox26_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox26.KeyDown
-        If e.KeyValue = 13 Then TextBox27.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox27.Focus()
     End Sub
 
     Private Sub TextBox27_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox27.KeyDown
-        If e.KeyValue = 13 Then TextBox23.Focus()
+        If e.KeyCode = Keys.Enter Then TextBox23.Focus()
     End Sub
 
 

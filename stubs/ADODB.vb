@@ -20,15 +20,19 @@ Namespace Global.ADODB
         adLockReadOnly = 1
     End Enum
 
+    Public Enum ObjectStateEnum
+        adStateClosed = 0
+        adStateOpen = 1
+    End Enum
+
     Public Class Connection
         Public ConnectionString As String = ""
         Friend OleDb As System.Data.OleDb.OleDbConnection
 
-        ''' <summary>0 when closed, 1 when open.</summary>
         Public ReadOnly Property State() As Integer
             Get
-                If OleDb Is Nothing Then Return 0
-                If OleDb.State = System.Data.ConnectionState.Open Then Return 1 Else Return 0
+                If OleDb Is Nothing Then Return ObjectStateEnum.adStateClosed
+                If OleDb.State = System.Data.ConnectionState.Open Then Return ObjectStateEnum.adStateOpen Else Return ObjectStateEnum.adStateClosed
             End Get
         End Property
 
@@ -83,10 +87,9 @@ Namespace Global.ADODB
         Friend tRows As System.Data.DataTable
         Friend iPosition As Integer
 
-        ''' <summary>0 when closed, 1 when open.</summary>
         Public ReadOnly Property State() As Integer
             Get
-                If tRows Is Nothing Then Return 0 Else Return 1
+                If tRows Is Nothing Then Return ObjectStateEnum.adStateClosed Else Return ObjectStateEnum.adStateOpen
             End Get
         End Property
 
