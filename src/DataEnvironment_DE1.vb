@@ -22,7 +22,7 @@ Public Class DataEnvironment_DE1
 		
 		#Region "Designer Generated Initialization"
 		CnPB = New ADODB.Connection()
-		CnPB.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sncdb\SNCENTDB.mdb;Persist Secur" & "ity Info=False;"
+		CnPB.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sncdb\SNCENTDB.mdb;Persist Security Info=False;"
 		m_Connections.Add(CnPB, "CnPB")
 		m_CMItemHeader = New ADODB.Command()
 		rsCMItemHeader = New ADODB.Recordset()
