@@ -1,5 +1,4 @@
 Partial Friend Class Form1
-    Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' Selects the list used by detail edits and additions: ListView5 when True, ListView2 when
     ''' False.

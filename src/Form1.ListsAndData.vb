@@ -1,5 +1,4 @@
 Partial Friend Class Form1
-    Inherits System.Windows.Forms.Form
 	Public iBoxNum As Integer
 
     Public bEmptyingListView5 As Boolean
