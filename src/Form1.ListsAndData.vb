@@ -16,6 +16,8 @@ Partial Friend Class Form1
         ' none to open.
         If GroupBox2.Visible = True Then Exit Sub
         If ListView1.Items.Count = 0 Then Exit Sub
+        ' The item is chosen: the panels that empty TB1 to TB4 later run no lookup that moves iSetListNum.
+        iBoxNum = 0
 
         GroupBox1.Visible = True
         Refresh()

@@ -13,6 +13,20 @@ Public Class FindAndKeyTests
     End Sub
 
     <Fact>
+    Public Sub FoundItemIsSavedToItsOwnRowAfterAPanelClearsTheLookupBoxes()
+        Using Form As Project1.Form1 = OpenWithLists()
+            PressKey(Form.TB3, Keys.D0)
+            Form.TB3.Text = "0000000002"
+            Form.Button17.PerformClick()
+            Form.ListView5.Items(0).Selected = True
+            Form.Button6.PerformClick()
+            Form.TextBox5.Text = "Rye"
+            Form.Button5.PerformClick()
+            Assert.Equal("Milk|Rye", Form.ListView1.Items(0).SubItems(3).Text & "|" & Form.ListView1.Items(1).SubItems(3).Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DescriptionPrefixFindsInAnyCaseAndNoMatchClears()
         Using Form As Project1.Form1 = OpenWithLists()
             PressKey(Form.TB4, Keys.B)
